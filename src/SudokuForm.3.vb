@@ -269,7 +269,8 @@ Partial Friend Class SudokuForm
                         Else
                             ' Inside a trial guess, this dead end rebuilds the grid from
                             ' tab_kopie_SUDO and places the other option of the guess. Outside a
-                            ' guess, uitz_gedaan is set to 100 instead.
+                            ' guess, uitz_gedaan is set to 100 and the call ends without placing,
+                            ' so the dead end does not count as progress and the solve can end.
                             If PROBEERUIT = True Then
                                 ' mislukte gok: herstel de bewaarde tabel
                                 herstel_MOG = MOG
@@ -330,6 +331,10 @@ Partial Friend Class SudokuForm
                                 PROBEERUIT = False
                             Else
                                 uitz_gedaan = 100
+                                rij = rij_E
+                                kol = kol_E
+                                GEVMOG = False
+                                Exit Sub
                             End If
                             Opmerk.Text = " Fout hersteld na mislukte gok "
                             ' Puts the caller's MOG back to the value saved in herstel_MOG before
