@@ -1,0 +1,209 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives SudokuForm as a person would: cell texts, check boxes and button clicks, then reads the
+''' cells (CellA to CellI are columns 1 to 9, the index is the row), Kompleet (Oplos) and Opmerk.
+''' Grids are written row by row as 81 characters, "." for an empty cell.
+''' </summary>
+Public Class SudokuFormTests
+    Implements IDisposable
+
+    ' MONO_IOMAP=all (set by the README's test command) finds the form's C:\tmp path here, below the
+    ' working folder.
+    Private Const TestFile As String = "C:/tmp/SudokuTestCase.txt"
+    Private Const Puzzle As String = "53..7....6..195....98....6.8...6...34..8.3..17...2...6.6....28....419..5....8..79"
+    Private Const Solution As String = "534678912672195348198342567859761423426853791713924856961537284287419635345286179"
+    ' The solution with three cells open, so Kompleet shows the other six digits from the start.
+    Private Const NearlyFull As String = "53.67891267219534819834256785976142342685379171392485696153728428741963534528.17."
+    Private Const Stalling As String = "4839216579673458212518764935481329767295641381367982453726.95.4.142537.9.954.73.2"
+    Private Const Gambled As String = "483921657967345821251876493548132976729564138136798245372619584814253769695487312"
+    Private Const NoHope As String = " Druk op: Invoer.  Voer daarna de Sudoku getallen in. "
+    Private Const Unfinished As String = "Jammer, waarschijnlijk is de invoer niet kompleet"
+
+    Private ReadOnly forms As New List(Of SudokuForm)
+
+    Public Sub New()
+        Dispose()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In forms
+            f.Close()
+        Next
+        If IO.File.Exists(TestFile) Then IO.File.Delete(TestFile)
+    End Sub
+
+    Private Function Opened() As SudokuForm
+        Dim f As New SudokuForm
+        forms.Add(f)
+        f.Show()
+        Return f
+    End Function
+
+    Private Function Loaded(givens As String) As SudokuForm
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(TestFile))
+        IO.File.WriteAllLines(TestFile, Enumerable.Range(0, 9).Select(Function(r) givens.Substring(9 * r, 9).Replace("."c, " "c)))
+        Return Opened()
+    End Function
+
+    Private Function Typed(givens As String) As SudokuForm
+        Dim f = Opened()
+        f.InvoerCommand.PerformClick()
+        For i = 0 To 80
+            If givens(i) <> "."c Then Cells(f)(i Mod 9)(CShort(i \ 9 + 1)).Text = givens(i)
+        Next
+        f.BevInvoerCommand.PerformClick()
+        Return f
+    End Function
+
+    Private Shared Function Cells(f As SudokuForm) As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray()
+        Return {f.CellA, f.CellB, f.CellC, f.CellD, f.CellE, f.CellF, f.CellG, f.CellH, f.CellI}
+    End Function
+
+    Private Shared Function Grid(f As SudokuForm) As String
+        Return String.Concat(Enumerable.Range(0, 81).Select(Function(i) Cells(f)(i Mod 9)(CShort(i \ 9 + 1)).Text.Trim().PadLeft(1, "."c)))
+    End Function
+
+    Private Shared Function Kompleet(f As SudokuForm) As String
+        Return String.Concat(Enumerable.Range(1, 9).Select(Function(i) f.Oplos(CShort(i)).Text))
+    End Function
+
+    <Fact>
+    Public Sub Start_without_test_file_shows_an_empty_grid_and_asks_for_Invoer()
+        Dim f = Opened()
+        Assert.Equal("Sudoku Blad", f.Text)
+        Assert.Equal(New String("."c, 81), Grid(f))
+        Assert.False(f.StartCommand.Enabled)
+        Assert.Equal(NoHope, f.Opmerk.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Start_with_test_file_shows_its_givens_and_the_digits_given_nine_times()
+        Dim f = Loaded(NearlyFull)
+        Assert.Equal(NearlyFull, Grid(f))
+        Assert.Equal("123 5 78 ", Kompleet(f))
+        Assert.True(f.StartCommand.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Invoer_clears_the_grid_for_typing()
+        Dim f = Loaded(NearlyFull)
+        f.InvoerCommand.PerformClick()
+        Assert.True(Enumerable.Range(0, 81).All(Function(i) Cells(f)(i Mod 9)(CShort(i \ 9 + 1)).Text = " "))
+        Assert.Equal(New String(" "c, 9), Kompleet(f))
+        Assert.False(f.StartCommand.Visible)
+        Assert.False(f.HerstartCommand.Visible)
+        Assert.False(f.InvoerCommand.Enabled)
+        Assert.True(f.BevInvoerCommand.Enabled)
+        Assert.Equal(" Vul nu de velden in en sluit af met: Bevestig ", f.Opmerk.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Bevestig_takes_the_typed_givens_and_leaves_single_spaces_empty()
+        Dim f = Typed(NearlyFull)
+        Assert.Equal("123 5 78 ", Kompleet(f))
+        Assert.True(f.StartCommand.Visible And f.StartCommand.Enabled And f.HerstartCommand.Visible)
+        Assert.False(f.BevInvoerCommand.Enabled)
+        Assert.Equal(" Om te beginnen druk op: Start ", f.Opmerk.Text)
+        f.StartCommand.PerformClick()
+        Assert.Equal(Solution, Grid(f))
+    End Sub
+
+    <Fact>
+    Public Sub Start_solves_a_grid_that_its_techniques_finish()
+        Dim f = Loaded(Puzzle)
+        f.StartCommand.PerformClick()
+        Assert.Equal(Solution, Grid(f))
+        Assert.Equal("123456789", Kompleet(f))
+        Assert.Equal(" Sudoku succesvol ingevuld! ", f.Opmerk.Text)
+        Assert.Equal(Drawing.Color.FromArgb(128, 128, 128).ToArgb(), f.CellA(1).ForeColor.ToArgb())
+        Assert.False(f.StartCommand.Enabled)
+        Assert.True(f.HerstartCommand.Enabled)
+    End Sub
+
+    ' Too few givens stall the passes; a contradiction typed by mistake reaches the dead end of the
+    ' block lines, which outside a guess must end the solve instead of repeating itself.
+    <Theory>
+    <InlineData("53..7....6..195.............................................................8..79")>
+    <InlineData("1...........1...........234......................................................")>
+    Public Sub Start_gives_up_on_a_grid_it_cannot_finish(givens As String)
+        Dim f = Typed(givens)
+        ' With the module notes on, every round of the dead end changes the note.
+        f.Check_module.Checked = True
+        Dim deadEnds = 0
+        AddHandler f.Opmerk.TextChanged, Sub()
+                                             If f.Opmerk.Text = " Fout hersteld na mislukte gok " Then deadEnds += 1
+                                             If deadEnds > 100 Then Throw New TimeoutException("the solve does not end")
+                                         End Sub
+        f.StartCommand.PerformClick()
+        Assert.Equal(Unfinished, f.Opmerk.Text)
+        Assert.Contains(".", Grid(f))
+    End Sub
+
+    <Fact>
+    Public Sub Uitproberen_guesses_in_a_block_with_two_empty_cells_when_the_passes_stall()
+        Dim f = Loaded(Stalling)
+        f.StartCommand.PerformClick()
+        Assert.Equal(Unfinished, f.Opmerk.Text)
+        Assert.Equal(Stalling, Grid(f))
+        f.HerstartCommand.PerformClick()
+        f.Check_uitproberen.Checked = True
+        f.StartCommand.PerformClick()
+        Assert.Equal(" Sudoku succesvol ingevuld! (na een gok) ", f.Opmerk.Text)
+        Assert.Equal(Gambled, Grid(f))
+    End Sub
+
+    <Fact>
+    Public Sub Tussenstap_shows_each_placed_digit_in_red_with_a_message_box()
+        Dim f = Loaded(NearlyFull)
+        f.Check_tussenstap.Checked = True
+        Dim boxes As New List(Of String)
+        Using closer As New Timer With {.Interval = 50}
+            AddHandler closer.Tick, Sub()
+                                        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(o) Not TypeOf o Is SudokuForm).ToList()
+                                            boxes.Add(String.Concat(Enumerable.Range(0, 81).Where(Function(i) Cells(f)(i Mod 9)(CShort(i \ 9 + 1)).ForeColor = Drawing.Color.Red).Select(Function(i) $"{i \ 9 + 1}{i Mod 9 + 1}")))
+                                            box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            f.StartCommand.PerformClick()
+        End Using
+        Assert.Equal({"13", "96", "99"}, boxes.OrderBy(Function(b) b))
+        Assert.Equal(Solution, Grid(f))
+    End Sub
+
+    <Fact>
+    Public Sub Module_option_shows_the_technique_at_work()
+        Dim f = Loaded(Puzzle)
+        f.Check_module.Checked = True
+        Dim notes As New HashSet(Of String)
+        AddHandler f.Opmerk.TextChanged, Sub() notes.Add(f.Opmerk.Text)
+        f.StartCommand.PerformClick()
+        Assert.Superset(New HashSet(Of String) From {" Module BLOKLIJNEN Horizontaal ", " Module BLOKLIJNEN Verticaal ", " Module LIJNEN Horizontaal ", " Module LIJNEN Verticaal ", " Module BLOKKEN ", " Module CEL "}, notes)
+    End Sub
+
+    <Fact>
+    Public Sub Herstart_loads_the_test_file_again()
+        Dim f = Loaded(Puzzle)
+        f.StartCommand.PerformClick()
+        f.HerstartCommand.PerformClick()
+        Assert.Equal(Puzzle, Grid(f))
+        Assert.Equal(New String(" "c, 9), Kompleet(f))
+        Assert.True(f.StartCommand.Enabled)
+        Assert.False(f.HerstartCommand.Enabled)
+        Assert.Equal(" Begin opnieuw met: Start ", f.Opmerk.Text)
+        Assert.Equal(Drawing.ColorTranslator.FromOle(&H80000008), f.CellA(1).ForeColor)
+    End Sub
+
+    ' Each grid stays unfinished when its technique is left out: the exception table of the lines
+    ' (a digit confined to one block of a line), the naked pair and the naked triple.
+    <Theory>
+    <InlineData(".....2.9..3.1..8....9.786.5..4..7.62...3..5......6....8.5........6.9..........1.8", "458632791637159824129478635584917362962384517371265489815723946746891253293546178")>
+    <InlineData(".....5.....9.3...48.4.2.1.6......9..2...7.....7.5...4.96....45....2.....4.1..3.68", "632145897719638524854729136146382975295471683378596241963817452587264319421953768")>
+    <InlineData("8...32..6........5..6..417...74...321.3.8.....5.2....7.31..6.5.................61", "875132946314697285296854173687419532123785694459263817731926458568341729942578361")>
+    Public Sub Start_finishes_grids_that_need_the_exception_table_or_the_naked_techniques(givens As String, solved As String)
+        Dim f = Loaded(givens)
+        f.StartCommand.PerformClick()
+        Assert.Equal(solved, Grid(f))
+    End Sub
+End Class
