@@ -196,11 +196,14 @@ Public Class SudokuFormTests
     End Sub
 
     ' Each grid stays unfinished when its technique is left out: the exception table of the lines
-    ' (a digit confined to one block of a line), the naked pair and the naked triple.
+    ' (a digit confined to one block of a line), that of the blocks (a digit confined to one line of
+    ' a block), the naked pair, the naked triple and the triple of three pairs.
     <Theory>
     <InlineData(".....2.9..3.1..8....9.786.5..4..7.62...3..5......6....8.5........6.9..........1.8", "458632791637159824129478635584917362962384517371265489815723946746891253293546178")>
+    <InlineData("..7.9.3...8...1.2.5.9...4..3....5..2...6.4.....691.........953.........17.53..28.", "127498356684531927539267418341785692958624173276913845862179534493852761715346289")>
     <InlineData(".....5.....9.3...48.4.2.1.6......9..2...7.....7.5...4.96....45....2.....4.1..3.68", "632145897719638524854729136146382975295471683378596241963817452587264319421953768")>
-    <InlineData("8...32..6........5..6..417...74...321.3.8.....5.2....7.31..6.5.................61", "875132946314697285296854173687419532123785694459263817731926458568341729942578361")>
+    <InlineData("..4...75337......69.....2..5...1...9.1.5.........2........931.82..4....5..78...9.", "624189753371245986985376241542617839719538462863924517456793128298461375137852694")>
+    <InlineData("74...92.3....7..56.9.6.24.7..2...6....45....8....47...8..9.3...........5..9.6....", "746859213283471956195632487572318649314596728968247531857923164621784395439165872")>
     Public Sub Start_finishes_grids_that_need_the_exception_table_or_the_naked_techniques(givens As String, solved As String)
         Dim f = Loaded(givens)
         f.StartCommand.PerformClick()
