@@ -17,7 +17,7 @@ Public Class SudokuFormTests
     Private Const NearlyFull As String = "53.67891267219534819834256785976142342685379171392485696153728428741963534528.17."
     Private Const Stalling As String = "4839216579673458212518764935481329767295641381367982453726.95.4.142537.9.954.73.2"
     Private Const Gambled As String = "483921657967345821251876493548132976729564138136798245372619584814253769695487312"
-    Private Const NoHope As String = " Druk op: Invoer.  Voer daarna de Sudoku getallen in. "
+    Private Const AskForInvoer As String = " Druk op: Invoer.  Voer daarna de Sudoku getallen in. "
     Private Const Unfinished As String = "Jammer, waarschijnlijk is de invoer niet kompleet"
 
     Private ReadOnly forms As New List(Of SudokuForm)
@@ -50,18 +50,19 @@ Public Class SudokuFormTests
         Dim f = Opened()
         f.InvoerCommand.PerformClick()
         For i = 0 To 80
-            If givens(i) <> "."c Then Cells(f)(i Mod 9)(CShort(i \ 9 + 1)).Text = givens(i)
+            If givens(i) <> "."c Then Cell(f, i).Text = givens(i)
         Next
         f.BevInvoerCommand.PerformClick()
         Return f
     End Function
 
-    Private Shared Function Cells(f As SudokuForm) As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray()
-        Return {f.CellA, f.CellB, f.CellC, f.CellD, f.CellE, f.CellF, f.CellG, f.CellH, f.CellI}
+    ' Cell i of the grid, counted row by row from 0.
+    Private Shared Function Cell(f As SudokuForm, i As Integer) As TextBox
+        Return {f.CellA, f.CellB, f.CellC, f.CellD, f.CellE, f.CellF, f.CellG, f.CellH, f.CellI}(i Mod 9)(CShort(i \ 9 + 1))
     End Function
 
     Private Shared Function Grid(f As SudokuForm) As String
-        Return String.Concat(Enumerable.Range(0, 81).Select(Function(i) Cells(f)(i Mod 9)(CShort(i \ 9 + 1)).Text.Trim().PadLeft(1, "."c)))
+        Return String.Concat(Enumerable.Range(0, 81).Select(Function(i) Cell(f, i).Text.Trim().PadLeft(1, "."c)))
     End Function
 
     Private Shared Function Kompleet(f As SudokuForm) As String
@@ -74,7 +75,7 @@ Public Class SudokuFormTests
         Assert.Equal("Sudoku Blad", f.Text)
         Assert.Equal(New String("."c, 81), Grid(f))
         Assert.False(f.StartCommand.Enabled)
-        Assert.Equal(NoHope, f.Opmerk.Text)
+        Assert.Equal(AskForInvoer, f.Opmerk.Text)
     End Sub
 
     <Fact>
@@ -89,7 +90,7 @@ Public Class SudokuFormTests
     Public Sub Invoer_clears_the_grid_for_typing()
         Dim f = Loaded(NearlyFull)
         f.InvoerCommand.PerformClick()
-        Assert.True(Enumerable.Range(0, 81).All(Function(i) Cells(f)(i Mod 9)(CShort(i \ 9 + 1)).Text = " "))
+        Assert.True(Enumerable.Range(0, 81).All(Function(i) Cell(f, i).Text = " "))
         Assert.Equal(New String(" "c, 9), Kompleet(f))
         Assert.False(f.StartCommand.Visible)
         Assert.False(f.HerstartCommand.Visible)
@@ -161,7 +162,7 @@ Public Class SudokuFormTests
         Using closer As New Timer With {.Interval = 50}
             AddHandler closer.Tick, Sub()
                                         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(o) Not TypeOf o Is SudokuForm).ToList()
-                                            boxes.Add(String.Concat(Enumerable.Range(0, 81).Where(Function(i) Cells(f)(i Mod 9)(CShort(i \ 9 + 1)).ForeColor = Drawing.Color.Red).Select(Function(i) $"{i \ 9 + 1}{i Mod 9 + 1}")))
+                                            boxes.Add(String.Concat(Enumerable.Range(0, 81).Where(Function(i) Cell(f, i).ForeColor.ToArgb() = Drawing.Color.Red.ToArgb()).Select(Function(i) $"{i \ 9 + 1}{i Mod 9 + 1}")))
                                             box.Close()
                                         Next
                                     End Sub
