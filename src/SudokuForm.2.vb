@@ -404,6 +404,7 @@ Partial Friend Class SudokuForm
 
         InvoerCommand.Enabled = True
         StartCommand.Enabled = True
+        PROBEERUIT_OOIT = False
 
         For R = 1 To 9
             For K = 1 To 9
@@ -497,6 +498,7 @@ Partial Friend Class SudokuForm
         For rij = 1 To 9
             Call Proc_OplosrijVullen(rij)
         Next
+        Call Proc_ini_Uitzondering()
 
         ' initialiseren eerste resultaat sudoku
         StartCommand.Visible = True

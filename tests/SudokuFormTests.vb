@@ -48,13 +48,17 @@ Public Class SudokuFormTests
 
     Private Function Typed(givens As String) As SudokuForm
         Dim f = Opened()
+        TypeInto(f, givens)
+        Return f
+    End Function
+
+    Private Shared Sub TypeInto(f As SudokuForm, givens As String)
         f.InvoerCommand.PerformClick()
         For i = 0 To 80
             If givens(i) <> "."c Then Cell(f, i).Text = givens(i)
         Next
         f.BevInvoerCommand.PerformClick()
-        Return f
-    End Function
+    End Sub
 
     ' Cell i of the grid, counted row by row from 0.
     Private Shared Function Cell(f As SudokuForm, i As Integer) As TextBox
@@ -108,6 +112,27 @@ Public Class SudokuFormTests
         Assert.Equal(" Om te beginnen druk op: Start ", f.Opmerk.Text)
         f.StartCommand.PerformClick()
         Assert.Equal(Solution, Grid(f))
+    End Sub
+
+    ' A typed grid starts afresh: the exception table and the guess flag of the solve before it
+    ' are not carried over.
+    <Fact>
+    Public Sub Bevestig_starts_afresh_after_an_earlier_solve()
+        Dim f = Typed("..9.6.5.8.6..917......5.......4.6.21.8...3....2..15..65....7.83..7...19.4.8.39..7")
+        f.StartCommand.PerformClick()
+        Assert.Equal(Unfinished, f.Opmerk.Text)
+        TypeInto(f, "...4..1...1..38..4...5..3...7.39...83.2....798.....53.437....6.9.6.2..41.....4...")
+        f.StartCommand.PerformClick()
+        Dim solved = "783469125215738694649512387574396218362185479891247536437951862956823741128674953"
+        Assert.All(Grid(f).Zip(solved, Function(placed, digit) placed = "."c OrElse placed = digit), AddressOf Assert.True)
+        f.Check_uitproberen.Checked = True
+        TypeInto(f, Stalling)
+        f.StartCommand.PerformClick()
+        Assert.Equal(" Sudoku succesvol ingevuld! (na een gok) ", f.Opmerk.Text)
+        f.Check_uitproberen.Checked = False
+        TypeInto(f, ".14...356..3..5948.5..631.......2..43.5.18.9.192.47.6.4.7.31..59....64.15..7842..")
+        f.StartCommand.PerformClick()
+        Assert.Equal(" Sudoku succesvol ingevuld! ", f.Opmerk.Text)
     End Sub
 
     <Fact>
