@@ -129,9 +129,9 @@ Partial Friend Class SudokuForm
         CONTROL_NAKED = False
         uitz_gedaan = 0
 
-        ' And binds tighter than Or, so the loop ends when the grid is complete, or when a pass
-        ' placed no new number and uitz_gedaan is above 99.
-        Do Until KOMPLEET = True Or NWGETAL = False And uitz_gedaan > 99
+        ' The loop ends when the grid is complete, or below when a pass placed no new number and
+        ' uitz_gedaan is above 99, so the pass that raises it to 100 is still followed by one more.
+        Do Until KOMPLEET = True
 
             NWGETAL = False
             ' MOG is a String. With implicit conversion, MOG + 1 adds numerically and stores the
@@ -290,6 +290,7 @@ Partial Friend Class SudokuForm
                 Else
                     If uitz_gedaan > 99 Then
                         Opmerk.Text = "Jammer niet genoeg kennis om de reeks op te lossen"
+                        Exit Do
                     Else
                         CONTROL_UITZ = True
                         ' A pass that places nothing raises uitz_gedaan by 10. From 0 that gives

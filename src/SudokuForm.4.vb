@@ -642,7 +642,7 @@ Partial Friend Class SudokuForm
 		Dim uitz_pos1 As Integer
 		Dim uitz_pos2 As Integer
 		Dim uitz_control_MOG As Integer
-		Dim tab_naked_pair(81, 3) As Integer
+		Dim tab_naked_pair(3240, 3) As Integer
 		Dim uitz_MOG_STRING(9) As String
 		Dim uitz_rij1_string As String
 		Dim uitz_rij2_string As String

@@ -23,11 +23,11 @@ Partial Class SudokuForm
 
         Dim bep(81, 3) As Object
         Dim b_adm(81, 3) As Object
-        ' Rows 0 to 20, one per recorded triple. Columns 2 and 3 hold the positions of the two
+        ' Rows 0 to 81, one per recorded triple. Columns 2 and 3 hold the positions of the two
         ' partners in that group.
-        Dim uitzTrB(20, 3) As Object
-        Dim uitzTrR(20, 3) As Object
-        Dim uitzTrK(20, 3) As Object
+        Dim uitzTrB(81, 3) As Object
+        Dim uitzTrR(81, 3) As Object
+        Dim uitzTrK(81, 3) As Object
         ' Row per recorded triple: column 1 is the candidate string, column 2 is the position, and
         ' columns 3 to 17 are the partner slots.
         Dim CTab(81, 17) As Object
@@ -255,7 +255,7 @@ Partial Class SudokuForm
                         Else
                             Call Proc_behoort_bijRij(rijTr, kolTr, startB, startR, GEV)
                             If GEV Then
-                                b_adm(jTab, 1) = inhoudR
+                                b_adm(jTab, 1) = inhoudT
                                 b_adm(jTab, 2) = iOudeKand
                                 b_adm(jTab, 3) = "R"
                                 jTab = jTab + 1

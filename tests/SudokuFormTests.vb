@@ -148,10 +148,12 @@ Public Class SudokuFormTests
     End Sub
 
     ' Too few givens stall the passes; a contradiction typed by mistake reaches the dead end of the
-    ' block lines, which outside a guess must end the solve instead of repeating itself.
+    ' block lines, which outside a guess must end the solve instead of repeating itself. With every
+    ' 1, 2 and 3 open, the naked pair finds 351 equal pairs and the naked triple 27 triples.
     <Theory>
     <InlineData("53..7....6..195.............................................................8..79")>
     <InlineData("1...........1...........234......................................................")>
+    <InlineData("5.46789..67..95.48.98.4.56785976.4..4.685.79.7..9.485696.5.7.84.874.96.5.45.86.79")>
     Public Sub Start_gives_up_on_a_grid_it_cannot_finish(givens As String)
         Dim f = Typed(givens)
         ' With the module notes on, every round of the dead end changes the note.
@@ -166,17 +168,21 @@ Public Class SudokuFormTests
         Assert.Contains(".", Grid(f))
     End Sub
 
-    <Fact>
-    Public Sub Uitproberen_guesses_in_a_block_with_two_empty_cells_when_the_passes_stall()
-        Dim f = Loaded(Stalling)
+    ' The second grid, with two solutions, only ever raises uitz_gedaan by 10 a pass, so the guess
+    ' comes in the pass after it reaches 100.
+    <Theory>
+    <InlineData(Stalling, Gambled)>
+    <InlineData(".2418.753371245986.8537.241542617839719538462863924517456793128298461375137852694", "924186753371245986685379241542617839719538462863924517456793128298461375137852694")>
+    Public Sub Uitproberen_guesses_in_a_block_with_two_empty_cells_when_the_passes_stall(givens As String, gambled As String)
+        Dim f = Loaded(givens)
         f.StartCommand.PerformClick()
         Assert.Equal(Unfinished, f.Opmerk.Text)
-        Assert.Equal(Stalling, Grid(f))
+        Assert.Equal(givens, Grid(f))
         f.HerstartCommand.PerformClick()
         f.Check_uitproberen.Checked = True
         f.StartCommand.PerformClick()
         Assert.Equal(" Sudoku succesvol ingevuld! (na een gok) ", f.Opmerk.Text)
-        Assert.Equal(Gambled, Grid(f))
+        Assert.Equal(gambled, Grid(f))
     End Sub
 
     <Fact>
