@@ -646,10 +646,6 @@ Partial Friend Class SudokuForm
 		Dim uitz_MOG_STRING(9) As String
 		Dim uitz_rij1_string As String
 		Dim uitz_rij2_string As String
-		Dim uitz_rij_head As String
-		Dim uitz_kol_head As String
-		Dim uitz_pos1_string As String
-		Dim uitz_pos2_string As String
 		Dim uitz_x As Integer, uitz_xx As Integer
 		'geef opdrachten indien het een controle-BLOKKEN betreft of niet
 		If Me.Check_module.CheckState = CheckState.Checked Then
@@ -672,14 +668,8 @@ Partial Friend Class SudokuForm
 						If uitz_rij1_string = uitz_rij2_string Then
 							'geeft cijfers en SUDO-positie van beide posities door
 							tab_naked_pair(uitz_necessair, 1) = uitz_rij1_string
-							uitz_rij_head = CStr(uitz_rij)
-							uitz_kol_head = CStr(uitz_kol)
-							uitz_pos1_string = uitz_rij_head & uitz_kol_head
-							tab_naked_pair(uitz_necessair, 2) = uitz_pos1_string
-							uitz_rij_head = CStr(uitz_rij_volg)
-							uitz_kol_head = CStr(uitz_kol_volg)
-							uitz_pos2_string = uitz_rij_head & uitz_kol_head
-							tab_naked_pair(uitz_necessair, 3) = uitz_pos2_string
+							tab_naked_pair(uitz_necessair, 2) = uitz_rij & uitz_kol
+							tab_naked_pair(uitz_necessair, 3) = uitz_rij_volg & uitz_kol_volg
 							uitz_necessair = uitz_necessair + 1
 						End If
 					End If

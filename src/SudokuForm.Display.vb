@@ -2,14 +2,10 @@ Partial Friend Class SudokuForm
 	Inherits System.Windows.Forms.Form
 
 	Private Sub Proc_tab_oplos_aanvullen(ByRef MOG As String)
-		Dim X As Integer
-
 		' An empty MOG is skipped. A non-numeric MOG makes CInt throw.
 		If Not MOG = "" Then
 			' Slots 1 to 9 hold how many times each digit has been placed.
-			X = tab_SUDO_NR(CInt(MOG))
-			X = X + 1
-			tab_SUDO_NR(CInt(MOG)) = X
+			tab_SUDO_NR(CInt(MOG)) = tab_SUDO_NR(CInt(MOG)) + 1
 		End If
 	End Sub
 
@@ -22,39 +18,39 @@ Partial Friend Class SudokuForm
 				' The digit is shown only when its count is exactly 9, so the count must be
 				' updated before this call.
 				If tab_SUDO_NR(CInt(MOG)) = 9 Then
-					Oplos.Item(1).Text = CStr(1)
+					Oplos.Item(1).Text = "1"
 				End If
 			Case 2
 				If tab_SUDO_NR(CInt(MOG)) = 9 Then
-					Oplos.Item(2).Text = CStr(2)
+					Oplos.Item(2).Text = "2"
 				End If
 			Case 3
 				If tab_SUDO_NR(CInt(MOG)) = 9 Then
-					Oplos.Item(3).Text = CStr(3)
+					Oplos.Item(3).Text = "3"
 				End If
 			Case 4
 				If tab_SUDO_NR(CInt(MOG)) = 9 Then
-					Oplos.Item(4).Text = CStr(4)
+					Oplos.Item(4).Text = "4"
 				End If
 			Case 5
 				If tab_SUDO_NR(CInt(MOG)) = 9 Then
-					Oplos.Item(5).Text = CStr(5)
+					Oplos.Item(5).Text = "5"
 				End If
 			Case 6
 				If tab_SUDO_NR(CInt(MOG)) = 9 Then
-					Oplos.Item(6).Text = CStr(6)
+					Oplos.Item(6).Text = "6"
 				End If
 			Case 7
 				If tab_SUDO_NR(CInt(MOG)) = 9 Then
-					Oplos.Item(7).Text = CStr(7)
+					Oplos.Item(7).Text = "7"
 				End If
 			Case 8
 				If tab_SUDO_NR(CInt(MOG)) = 9 Then
-					Oplos.Item(8).Text = CStr(8)
+					Oplos.Item(8).Text = "8"
 				End If
 			Case 9
 				If tab_SUDO_NR(CInt(MOG)) = 9 Then
-					Oplos.Item(9).Text = CStr(9)
+					Oplos.Item(9).Text = "9"
 				End If
 		End Select
 

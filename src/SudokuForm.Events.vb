@@ -54,11 +54,7 @@ Partial Friend Class SudokuForm
                 Next K
                 R = R + 1
             Loop
-            ' FileClose takes an array of file numbers. This closes the number 10 opened above.
-            Dim fileNumbers(0) As Integer
-            fileNumbers(0) = 10
-
-            FileClose(fileNumbers)
+            FileClose(10)
         End If
 
         ' This local rij hides the field of the same name, so the field keeps its value.

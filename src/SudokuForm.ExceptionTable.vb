@@ -227,11 +227,8 @@ Partial Friend Class SudokuForm
         ' kol voor de volledigheid
 
         GEV = False
-        Dim rijStr As String
 
-        rijStr = CStr(rij)
-
-        If ZR = CDbl(rijStr) Then GEV = True
+        If ZR = rij Then GEV = True
     End Sub
 
     ''' <summary>
@@ -242,10 +239,7 @@ Partial Friend Class SudokuForm
 
         GEV = False
 
-        Dim kolStr As String
-        kolStr = CStr(kol)
-
-        If ZK = CDbl(kolStr) Then GEV = True
+        If ZK = kol Then GEV = True
 
     End Sub
 
@@ -657,7 +651,7 @@ Partial Friend Class SudokuForm
                 GEV = GELIJKAAN
                 gevpos = pos
             End If
-            pos = CShort(pos + 1)
+            pos = pos + 1
         Loop
 
 
@@ -688,7 +682,7 @@ Partial Friend Class SudokuForm
                     End If
                 End If
             End If
-            pos = CShort(pos + 1) ' postitie in UITZONDERTABEL (rij of kolom)
+            pos = pos + 1 ' postitie in UITZONDERTABEL (rij of kolom)
         Loop
 
     End Sub
@@ -740,7 +734,7 @@ Partial Friend Class SudokuForm
                 End If
 
             End If
-            pos = CShort(pos + 1) ' postitie in UITZONDERTABEL (rij of kolom)
+            pos = pos + 1 ' postitie in UITZONDERTABEL (rij of kolom)
         Loop
 
 
@@ -968,7 +962,7 @@ Partial Friend Class SudokuForm
                 ' A duplicate digit in the block overwrites its position and leaves an extra 0 in
                 ' tab_locatie.
                 mogelijk2 = CInt(tab_SUDO(rijBegin + supr, kolBegin + supkol))
-                tab_locatie(CInt(mogelijk2)) = mogelijk
+                tab_locatie(mogelijk2) = mogelijk
             End If
 
         Next teller
@@ -976,7 +970,7 @@ Partial Friend Class SudokuForm
 
         ' With more or fewer than two empty cells nothing is written and UP stays unchanged.
         If mogelijk1 = 2 Then
-            UP = CShort(UP + 1)
+            UP = UP + 1
 
             rijStr1 = Mid(UIT2, 1, 1)
             kolStr1 = Mid(UIT2, 2, 1)

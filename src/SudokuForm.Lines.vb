@@ -292,7 +292,7 @@ Partial Friend Class SudokuForm
                                     K = K + 1
                                 End While
                                 For j = 1 To 9
-                                    Oplos(CShort(j)).Text = " "
+                                    Oplos(j).Text = " "
                                 Next
                                 K = 1
                                 While K <= 9
@@ -430,7 +430,7 @@ Partial Friend Class SudokuForm
             While R <= 9 And GEENLEGEPLEK = False
                 If tab_locatie(R) = 0 Then        ' waarde R ontbreekt nog op deze lijn
                     ' MOG is a String field, so the digit is stored as its text.
-                    MOG = CInt(R)
+                    MOG = R
                     lbltmp = 1
                     For j = 1 To 9
                         tab_legeplek(j, 2) = 0

@@ -7,10 +7,8 @@ Partial Class SudokuForm
         Dim oudeRij As String
         Dim oudeKol As String
         Dim oudeTriple As String
-        Dim IRC As String
 
         Dim p As String
-        Dim c As String
         Dim iOudeKand As String
         Dim kand As String
         Dim inhoud As String
@@ -76,10 +74,7 @@ Partial Class SudokuForm
             p = tab_naked_adm(rij, kol)
             If Len(p) = 3 Then
                 bep(iNaked, 1) = p
-                c = CStr(rij)
-                IRC = CStr(kol)
-                iOudeKand = c & IRC
-                bep(iNaked, 2) = iOudeKand
+                bep(iNaked, 2) = rij & kol
                 iNaked = iNaked + 1
             End If
         Next
@@ -121,9 +116,7 @@ Partial Class SudokuForm
                 inhoudB = tab_naked_adm(rijB, kolB)
                 If Len(inhoudB) = 2 Then
                     If inhoudB = oudeBlok Then
-                        c = CStr(rijB)
-                        IRC = CStr(kolB)
-                        iOudeKand = c & IRC
+                        iOudeKand = rijB & kolB
                         ' The checks run in the order block, row, column, and the first one that
                         ' sets GEV decides the tag. A partner sharing both block and row is
                         ' therefore tagged "B".
@@ -162,9 +155,7 @@ Partial Class SudokuForm
                 inhoudR = tab_naked_adm(rijR, kolR)
                 If Len(inhoudR) = 2 Then
                     If inhoudR = oudeRij Then
-                        c = CStr(rijR)
-                        IRC = CStr(kolR)
-                        iOudeKand = c & IRC
+                        iOudeKand = rijR & kolR
                         Call Proc_behoort_bijBlok(rijR, kolR, startB, startR, GEV)
                         If GEV Then
                             b_adm(jTab, 1) = inhoudR
@@ -201,9 +192,7 @@ Partial Class SudokuForm
                 inhoudK = tab_naked_adm(rijK, kolK)
                 If Len(inhoudK) = 2 Then
                     If inhoudK = oudeKol Then
-                        c = CStr(rijK)
-                        IRC = CStr(kolK)
-                        iOudeKand = c & IRC
+                        iOudeKand = rijK & kolK
                         Call Proc_behoort_bijBlok(rijK, kolK, startB, startR, GEV)
                         If GEV Then
                             b_adm(jTab, 1) = inhoudK
@@ -238,9 +227,7 @@ Partial Class SudokuForm
             For iTrip = 1 To 81
                 Call Proc_bep_pos(iTrip, rijTr, kolTr)
                 inhoudT = tab_naked_adm(rijTr, kolTr)
-                c = CStr(rijTr)
-                IRC = CStr(kolTr)
-                iOudeKand = c & IRC
+                iOudeKand = rijTr & kolTr
                 If Len(inhoudT) = 3 Then
                     ' Another cell with the same three candidates also counts as a partner. The
                     ' triple's own cell is excluded by comparing position strings.

@@ -11,7 +11,6 @@ Partial Friend Class SudokuForm
         Dim Trip1, Trip2, Trip3, trip_ijx1, tab_knx2, tab_knx3, av_tijd As Integer
         Dim col0, Rij0, col1, Rij1, col2, Rij2 As Integer
         Dim sw0, sw1, sw2, sw3, sw4, sw5, sw6, sw_1, sw_2, sw_paar As String
-        Dim tp1, tp2, tp3, tp4, tp5, tp6 As String
         Dim Trip0_alg(3) As Object
         Dim pp As Integer
         If Check_module.CheckState = CheckState.Checked Then Opmerk.Text = " Module Naked Triple *3pairs* "
@@ -24,14 +23,12 @@ Partial Friend Class SudokuForm
             Call Proc_bep_pos(trip_ijx1, Rij0, col0)
             sw0 = tab_naked_adm(Rij0, col0)
             sw2 = Mid(sw0, 1, 1) : sw3 = Mid(sw0, 2, 1) 'pair1
-            tp1 = Rij0 : tp2 = col0
             If sw0 <> "" And Len(sw0) = 2 Then 'pair1 is pair
                 ' Starting after the previous index visits each cell combination only once.
                 For tab_knx2 = trip_ijx1 + 1 To 81
                     Call Proc_bep_pos(tab_knx2, Rij1, col1)
                     sw1 = tab_naked_adm(Rij1, col1)
                     sw4 = Mid(sw1, 1, 1) : sw5 = Mid(sw1, 2, 1)
-                    tp3 = Rij1 : tp4 = col1
                     If sw1 <> "" And Len(sw1) = 2 Then 'pair2 is pair
                         If sw2 = sw4 Or sw2 = sw5 Or (sw3 = sw4 Or sw3 = sw5) Then
                             If sw4 = sw2 Then
@@ -40,13 +37,13 @@ Partial Friend Class SudokuForm
                                 ' such as 12 and 12 give "22", which no third pair matches.
                                 If sw3 > sw5 Then sw_1 = sw5 : sw_2 = sw3 Else sw_1 = sw3 : sw_2 = sw5
                                 ' Row and column digits are joined, e.g. row 4, column 7 gives 47.
-                                Trip1 = CInt(tp1 & tp2) 'pair1 coord.
-                                Trip2 = CInt(tp3 & tp4) 'pair2 coord.
+                                Trip1 = CInt(Rij0 & col0) 'pair1 coord.
+                                Trip2 = CInt(Rij1 & col1) 'pair2 coord.
                                 Trip0_alg(1) = sw4 : Trip0_alg(2) = sw_1 : Trip0_alg(3) = sw_2
                             ElseIf sw4 = sw3 Then
                                 If sw2 > sw5 Then sw_1 = sw5 : sw_2 = sw2 Else sw_1 = sw2 : sw_2 = sw5
-                                Trip1 = CInt(tp1 & tp2) 'pair1 coord.
-                                Trip2 = CInt(tp3 & tp4) 'pair2 coord.
+                                Trip1 = CInt(Rij0 & col0) 'pair1 coord.
+                                Trip2 = CInt(Rij1 & col1) 'pair2 coord.
                                 Trip0_alg(1) = sw4 : Trip0_alg(2) = sw_1 : Trip0_alg(3) = sw_2
                             Else
                                 If sw5 = sw2 Then
@@ -54,22 +51,21 @@ Partial Friend Class SudokuForm
                                 Else
                                     If sw2 > sw4 Then sw_1 = sw4 : sw_2 = sw2 Else sw_1 = sw2 : sw_2 = sw4
                                 End If
-                                Trip1 = CInt(tp1 & tp2) 'pair1 coord.
-                                Trip2 = CInt(tp3 & tp4) 'pair2 coord.
+                                Trip1 = CInt(Rij0 & col0) 'pair1 coord.
+                                Trip2 = CInt(Rij1 & col1) 'pair2 coord.
                                 Trip0_alg(1) = sw5 : Trip0_alg(2) = sw_1 : Trip0_alg(3) = sw_2
                             End If
                             sw_paar = sw_1 + sw_2
                             For tab_knx3 = tab_knx2 + 1 To 81
                                 Call Proc_bep_pos(tab_knx3, Rij2, col2)
                                 sw6 = tab_naked_adm(Rij2, col2)
-                                tp5 = Rij2 : tp6 = col2
                                 If sw6 <> "" And Len(sw6) = 2 Then 'pair3 is pair
                                     ' Exact string match, so a triple is found only if candidate
                                     ' strings are stored low-high. Example: 12 and 13 share 1 and
                                     ' give sw_paar "23".
                                     If sw6 = sw_paar Then  'pair3 is het overblijvende pair
                                         av_tijd = av_tijd + 1
-                                        Trip3 = CInt(tp5 & tp6) 'pair3 coord.
+                                        Trip3 = CInt(Rij2 & col2) 'pair3 coord.
                                         ' All 81 cells are scanned, so matches spread over
                                         ' different rows and columns are counted in av_tijd but
                                         ' remove nothing.
