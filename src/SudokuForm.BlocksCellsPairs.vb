@@ -637,7 +637,7 @@ Partial Friend Class SudokuForm
 		Dim uitz_kol1 As Integer
 		Dim uitz_rij2 As Integer
 		Dim uitz_kol2 As Integer
-		Dim uitz_necessair As Integer
+		Dim nPaar As Integer
 		Dim uitz_MOG As Integer
 		Dim uitz_pos1 As Integer
 		Dim uitz_pos2 As Integer
@@ -651,7 +651,7 @@ Partial Friend Class SudokuForm
 		If Me.Check_module.CheckState = CheckState.Checked Then
 			Me.Opmerk.Text = " Module Naked Pair "
 		End If
-		uitz_necessair = 1 '1e naked pair bepalen
+		nPaar = 1 '1e naked pair bepalen
 		uitz_rij1_string = " "
 		uitz_rij2_string = " "
 		' Compares every cell with every later cell, so each matching pair is recorded once and
@@ -667,10 +667,10 @@ Partial Friend Class SudokuForm
 					If Not (uitz_rij2_string = "") Then
 						If uitz_rij1_string = uitz_rij2_string Then
 							'geeft cijfers en SUDO-positie van beide posities door
-							tab_naked_pair(uitz_necessair, 1) = uitz_rij1_string
-							tab_naked_pair(uitz_necessair, 2) = uitz_rij & uitz_kol
-							tab_naked_pair(uitz_necessair, 3) = uitz_rij_volg & uitz_kol_volg
-							uitz_necessair = uitz_necessair + 1
+							tab_naked_pair(nPaar, 1) = uitz_rij1_string
+							tab_naked_pair(nPaar, 2) = uitz_rij & uitz_kol
+							tab_naked_pair(nPaar, 3) = uitz_rij_volg & uitz_kol_volg
+							nPaar = nPaar + 1
 						End If
 					End If
 					uitz_xx = uitz_xx + 1
@@ -678,7 +678,7 @@ Partial Friend Class SudokuForm
 			End If
 		Next uitz_x
 
-		For uitz_x = 1 To uitz_necessair - 1
+		For uitz_x = 1 To nPaar - 1
 			uitz_MOG = tab_naked_pair(uitz_x, 1)
 			uitz_control_MOG = 1
 			' Splits the number back into digits. uitz_control_MOG ends one past the digit count,

@@ -19,12 +19,12 @@ Partial Friend Class SudokuForm
         ' 3 baansCoÜrdinaten (rij-kol) in een blok die MOGELIJK ZIJN voor de NAKTMOG/ MOG = x
         ' Alle andere vakken in het blok die voor deze MOG niet mogelijk zijn, kunnen worden opgevuld met de voornaamste MOG/ TMOG 
         ' Uitzonderingen (van tot) vastleggen
-        Dim coÜrd11 As Integer
-        Dim coÜrd12 As Integer
-        Dim coÜrd21 As Integer
-        Dim coÜrd22 As Integer
-        Dim coÜrd31 As Integer
-        Dim coÜrd32 As Integer
+        Dim blokRij1 As Integer
+        Dim blokKol1 As Integer
+        Dim blokRij2 As Integer
+        Dim blokKol2 As Integer
+        Dim blokRij3 As Integer
+        Dim blokKol3 As Integer
         Dim baanKol1 As Short
         Dim baanKol2 As Short
         Dim baanKol3 As Short
@@ -33,15 +33,15 @@ Partial Friend Class SudokuForm
         Dim baanRij3 As Short
 
 
-        'coÜrd1 uit elkaar halen
+        'coord1 uit elkaar halen
         baanRij1 = CShort(Mid(CStr(coord1), 1, 1))
         baanKol1 = CShort(Mid(CStr(coord1), 2, 1))
 
-        'coÜrd2 uit elkaar halen
+        'coord2 uit elkaar halen
         baanRij2 = CShort(Mid(CStr(coord2), 1, 1))
         baanKol2 = CShort(Mid(CStr(coord2), 2, 1))
 
-        'coÜrd3 uit elkaar halen
+        'coord3 uit elkaar halen
         baanRij3 = CShort(Mid(CStr(coord3), 1, 1))
         baanKol3 = CShort(Mid(CStr(coord3), 2, 1))
 
@@ -49,85 +49,85 @@ Partial Friend Class SudokuForm
         ' Maps the row to the three rows of its 3x3 block: rows 4, 5 and 6 all give 4, 5 and 6.
         ' The same rule is used for columns below and in the other block procedures.
         If (baanRij1 = 1 Or baanRij1 = 4 Or baanRij1 = 7) Then
-            coÜrd11 = baanRij1
-            coÜrd21 = baanRij1 + 1
-            coÜrd31 = baanRij1 + 2
+            blokRij1 = baanRij1
+            blokRij2 = baanRij1 + 1
+            blokRij3 = baanRij1 + 2
         End If
 
         If (baanRij1 = 2 Or baanRij1 = 5 Or baanRij1 = 8) Then
-            coÜrd11 = baanRij1 - 1
-            coÜrd21 = baanRij1
-            coÜrd31 = baanRij1 + 1
+            blokRij1 = baanRij1 - 1
+            blokRij2 = baanRij1
+            blokRij3 = baanRij1 + 1
         End If
 
         If (baanRij1 = 3 Or baanRij1 = 6 Or baanRij1 = 9) Then
-            coÜrd11 = baanRij1 - 2
-            coÜrd21 = baanRij1 - 1
-            coÜrd31 = baanRij1
+            blokRij1 = baanRij1 - 2
+            blokRij2 = baanRij1 - 1
+            blokRij3 = baanRij1
         End If
 
         If (baanKol1 = 1 Or baanKol1 = 4 Or baanKol1 = 7) Then
-            coÜrd12 = baanKol1
-            coÜrd22 = baanKol1 + 1
-            coÜrd32 = baanKol1 + 2
+            blokKol1 = baanKol1
+            blokKol2 = baanKol1 + 1
+            blokKol3 = baanKol1 + 2
         End If
 
         If (baanKol1 = 2 Or baanKol1 = 5 Or baanKol1 = 8) Then
-            coÜrd12 = baanKol1 - 1
-            coÜrd22 = baanKol1
-            coÜrd32 = baanKol1 + 1
+            blokKol1 = baanKol1 - 1
+            blokKol2 = baanKol1
+            blokKol3 = baanKol1 + 1
         End If
 
         If (baanKol1 = 3 Or baanKol1 = 6 Or baanKol1 = 9) Then
-            coÜrd12 = baanKol1 - 2
-            coÜrd22 = baanKol1 - 1
-            coÜrd32 = baanKol1
+            blokKol1 = baanKol1 - 2
+            blokKol2 = baanKol1 - 1
+            blokKol3 = baanKol1
         End If
 
 
         ' A block cell is skipped when it equals one of the three given cells. Filled cells are
         ' never marked, because only " " cells are written.
-        If Not ((coÜrd11 = baanRij1 And coÜrd12 = baanKol1) Or (coÜrd11 = baanRij2 And coÜrd12 = baanKol2) Or (coÜrd11 = baanRij3 And coÜrd12 = baanKol3)) Then
-            If tab_SUDO(coÜrd11, coÜrd12) = " " Then tab_Uitzonder(CInt(nakTMOG), coÜrd11, coÜrd12) = nakTMOG
+        If Not ((blokRij1 = baanRij1 And blokKol1 = baanKol1) Or (blokRij1 = baanRij2 And blokKol1 = baanKol2) Or (blokRij1 = baanRij3 And blokKol1 = baanKol3)) Then
+            If tab_SUDO(blokRij1, blokKol1) = " " Then tab_Uitzonder(CInt(nakTMOG), blokRij1, blokKol1) = nakTMOG
         End If
 
 
-        If Not ((coÜrd11 = baanRij1 And coÜrd22 = baanKol1) Or (coÜrd11 = baanRij2 And coÜrd22 = baanKol2) Or (coÜrd11 = baanRij3 And coÜrd22 = baanKol3)) Then
-            If tab_SUDO(coÜrd11, coÜrd22) = " " Then tab_Uitzonder(CInt(nakTMOG), coÜrd11, coÜrd22) = nakTMOG
+        If Not ((blokRij1 = baanRij1 And blokKol2 = baanKol1) Or (blokRij1 = baanRij2 And blokKol2 = baanKol2) Or (blokRij1 = baanRij3 And blokKol2 = baanKol3)) Then
+            If tab_SUDO(blokRij1, blokKol2) = " " Then tab_Uitzonder(CInt(nakTMOG), blokRij1, blokKol2) = nakTMOG
         End If
 
-        If Not ((coÜrd11 = baanRij1 And coÜrd32 = baanKol1) Or (coÜrd11 = baanRij2 And coÜrd32 = baanKol2) Or (coÜrd11 = baanRij3 And coÜrd32 = baanKol3)) Then
-            If tab_SUDO(coÜrd11, coÜrd32) = " " Then tab_Uitzonder(CInt(nakTMOG), coÜrd11, coÜrd32) = nakTMOG
+        If Not ((blokRij1 = baanRij1 And blokKol3 = baanKol1) Or (blokRij1 = baanRij2 And blokKol3 = baanKol2) Or (blokRij1 = baanRij3 And blokKol3 = baanKol3)) Then
+            If tab_SUDO(blokRij1, blokKol3) = " " Then tab_Uitzonder(CInt(nakTMOG), blokRij1, blokKol3) = nakTMOG
         End If
 
-        '' Tweede moet ook niet op Coüord1 en coord2 vallen
+        '' Tweede moet ook niet op coord1 en coord2 vallen
 
-        If Not ((coÜrd21 = baanRij1 And coÜrd12 = baanKol1) Or (coÜrd21 = baanRij2 And coÜrd12 = baanKol2) Or (coÜrd21 = baanRij3 And coÜrd12 = baanKol3)) Then
-            If tab_SUDO(coÜrd21, coÜrd12) = " " Then tab_Uitzonder(CInt(nakTMOG), coÜrd21, coÜrd12) = nakTMOG
+        If Not ((blokRij2 = baanRij1 And blokKol1 = baanKol1) Or (blokRij2 = baanRij2 And blokKol1 = baanKol2) Or (blokRij2 = baanRij3 And blokKol1 = baanKol3)) Then
+            If tab_SUDO(blokRij2, blokKol1) = " " Then tab_Uitzonder(CInt(nakTMOG), blokRij2, blokKol1) = nakTMOG
         End If
 
 
-        If Not ((coÜrd21 = baanRij1 And coÜrd22 = baanKol1) Or (coÜrd21 = baanRij2 And coÜrd22 = baanKol2) Or (coÜrd21 = baanRij3 And coÜrd22 = baanKol3)) Then
-            If tab_SUDO(coÜrd21, coÜrd22) = " " Then tab_Uitzonder(CInt(nakTMOG), coÜrd21, coÜrd22) = nakTMOG
+        If Not ((blokRij2 = baanRij1 And blokKol2 = baanKol1) Or (blokRij2 = baanRij2 And blokKol2 = baanKol2) Or (blokRij2 = baanRij3 And blokKol2 = baanKol3)) Then
+            If tab_SUDO(blokRij2, blokKol2) = " " Then tab_Uitzonder(CInt(nakTMOG), blokRij2, blokKol2) = nakTMOG
         End If
 
-        If Not ((coÜrd21 = baanRij1 And coÜrd32 = baanKol1) Or (coÜrd21 = baanRij2 And coÜrd32 = baanKol2) Or (coÜrd21 = baanRij3 And coÜrd32 = baanKol3)) Then
-            If tab_SUDO(coÜrd21, coÜrd32) = " " Then tab_Uitzonder(CInt(nakTMOG), coÜrd21, coÜrd32) = nakTMOG
+        If Not ((blokRij2 = baanRij1 And blokKol3 = baanKol1) Or (blokRij2 = baanRij2 And blokKol3 = baanKol2) Or (blokRij2 = baanRij3 And blokKol3 = baanKol3)) Then
+            If tab_SUDO(blokRij2, blokKol3) = " " Then tab_Uitzonder(CInt(nakTMOG), blokRij2, blokKol3) = nakTMOG
         End If
 
         '' derde
 
-        If Not ((coÜrd31 = baanRij1 And coÜrd12 = baanKol1) Or (coÜrd31 = baanRij2 And coÜrd12 = baanKol2) Or (coÜrd31 = baanRij3 And coÜrd12 = baanKol3)) Then
-            If tab_SUDO(coÜrd31, coÜrd12) = " " Then tab_Uitzonder(CInt(nakTMOG), coÜrd31, coÜrd12) = nakTMOG
+        If Not ((blokRij3 = baanRij1 And blokKol1 = baanKol1) Or (blokRij3 = baanRij2 And blokKol1 = baanKol2) Or (blokRij3 = baanRij3 And blokKol1 = baanKol3)) Then
+            If tab_SUDO(blokRij3, blokKol1) = " " Then tab_Uitzonder(CInt(nakTMOG), blokRij3, blokKol1) = nakTMOG
         End If
 
 
-        If Not ((coÜrd31 = baanRij1 And coÜrd22 = baanKol1) Or (coÜrd31 = baanRij2 And coÜrd22 = baanKol2) Or (coÜrd31 = baanRij3 And coÜrd22 = baanKol3)) Then
-            If tab_SUDO(coÜrd31, coÜrd22) = " " Then tab_Uitzonder(CInt(nakTMOG), coÜrd31, coÜrd22) = nakTMOG
+        If Not ((blokRij3 = baanRij1 And blokKol2 = baanKol1) Or (blokRij3 = baanRij2 And blokKol2 = baanKol2) Or (blokRij3 = baanRij3 And blokKol2 = baanKol3)) Then
+            If tab_SUDO(blokRij3, blokKol2) = " " Then tab_Uitzonder(CInt(nakTMOG), blokRij3, blokKol2) = nakTMOG
         End If
 
-        If Not ((coÜrd31 = baanRij1 And coÜrd32 = baanKol1) Or (coÜrd31 = baanRij2 And coÜrd32 = baanKol2) Or (coÜrd31 = baanRij3 And coÜrd32 = baanKol3)) Then
-            If tab_SUDO(coÜrd31, coÜrd32) = " " Then tab_Uitzonder(CInt(nakTMOG), coÜrd31, coÜrd32) = nakTMOG
+        If Not ((blokRij3 = baanRij1 And blokKol3 = baanKol1) Or (blokRij3 = baanRij2 And blokKol3 = baanKol2) Or (blokRij3 = baanRij3 And blokKol3 = baanKol3)) Then
+            If tab_SUDO(blokRij3, blokKol3) = " " Then tab_Uitzonder(CInt(nakTMOG), blokRij3, blokKol3) = nakTMOG
         End If
 
     End Sub
@@ -149,14 +149,14 @@ Partial Friend Class SudokuForm
         Dim uitzTRIP_kol3 As Short
         Dim i As Integer
 
-        'coÜrd1 uit elkaar halen 
+        'coord1 uit elkaar halen 
         uitzTRIP_rij = CInt(Mid(CStr(coord1), 1, 1))
         uitzTRIP_kol1 = CShort(Mid(CStr(coord1), 2, 1))
 
-        'coÜrd2 uit elkaar halen
+        'coord2 uit elkaar halen
         uitzTRIP_kol2 = CShort(Mid(CStr(coord2), 2, 1))
 
-        'coÜrd3 uit elkaar halen
+        'coord3 uit elkaar halen
         uitzTRIP_kol3 = CShort(Mid(CStr(coord3), 2, 1))
 
         ' bepalen welke andere locaties in de rij open gaten hebben
@@ -190,14 +190,14 @@ Partial Friend Class SudokuForm
         Dim i As Integer
 
 
-        'coÜrd1 uit elkaar halen 
+        'coord1 uit elkaar halen 
         uitzTRIP_kol = CInt(Mid(CStr(coord1), 2, 1))
         uitzTRIP_rij1 = CShort(Mid(CStr(coord1), 1, 1))
 
-        'coÜrd2 uit elkaar halen
+        'coord2 uit elkaar halen
         uitzTRIP_rij2 = CShort(Mid(CStr(coord2), 1, 1))
 
-        'coÜrd3 uit elkaar halen
+        'coord3 uit elkaar halen
         uitzTRIP_rij3 = CShort(Mid(CStr(coord3), 1, 1))
 
         ' bepalen welke andere locaties in de KOLOM open gaten hebben

@@ -9,15 +9,15 @@ Partial Class SudokuForm
         Dim oudeTriple As String
 
         Dim p As String
-        Dim iOudeKand As String
-        Dim kand As String
+        Dim positie As String
+        Dim triplePositie As String
         Dim inhoud As String
         Dim inhoudB As String
         Dim inhoudR As String = ""
         Dim inhoudK As String
         Dim inhoudT As String
 
-        Dim startB, startR As String
+        Dim startRij, startKol As String
 
         Dim bep(81, 3) As Object
         Dim b_adm(81, 3) As Object
@@ -44,7 +44,7 @@ Partial Class SudokuForm
         Dim ibep_pos As Integer
         Dim iTab, iTab2 As Integer
         Dim jTab As Integer
-        Dim jscripAantal As Integer
+        Dim aantalPartners As Integer
         Dim jbep_pos As Integer
         Dim rijB, kolB As Integer
         Dim iKol As Integer
@@ -95,10 +95,9 @@ Partial Class SudokuForm
             oudeRij = Mid$(inhoud, 1, 1) & Mid$(inhoud, 3, 1)
             oudeKol = Mid$(inhoud, 2, 1) & Mid$(inhoud, 3, 1)
             oudeTriple = inhoud
-            kand = bep(i, 2)
-            ' startB and startR hold the triple's row digit and column digit, despite their names.
-            startB = Mid$(kand, 1, 1)
-            startR = Mid$(kand, 2, 1)
+            triplePositie = bep(i, 2)
+            startRij = Mid$(triplePositie, 1, 1)
+            startKol = Mid$(triplePositie, 2, 1)
             ' The slots are reset to " " for every triple so entries from an earlier triple are
             ' not copied into CTab. A " " in the tag field marks an empty slot.
             For iTab = 1 To 81
@@ -107,42 +106,41 @@ Partial Class SudokuForm
                 Next
             Next
             jTab = 1
-            ' jscripAantal always equals jTab - 1, the number of partner cells found for this
-            ' triple.
-            jscripAantal = 0
+            ' aantalPartners always equals jTab - 1.
+            aantalPartners = 0
             ' blokken
             For jbep_pos = 1 To 81
                 Call Proc_bep_pos(jbep_pos, rijB, kolB)
                 inhoudB = tab_naked_adm(rijB, kolB)
                 If Len(inhoudB) = 2 Then
                     If inhoudB = oudeBlok Then
-                        iOudeKand = rijB & kolB
+                        positie = rijB & kolB
                         ' The checks run in the order block, row, column, and the first one that
                         ' sets GEV decides the tag. A partner sharing both block and row is
                         ' therefore tagged "B".
-                        Call Proc_behoort_bijBlok(rijB, kolB, startB, startR, GEV)
+                        Call Proc_behoort_bijBlok(rijB, kolB, startRij, startKol, GEV)
                         If GEV Then
                             b_adm(jTab, 1) = inhoudB
-                            b_adm(jTab, 2) = iOudeKand
+                            b_adm(jTab, 2) = positie
                             b_adm(jTab, 3) = "B"
                             jTab = jTab + 1
-                            jscripAantal = jscripAantal + 1
+                            aantalPartners = aantalPartners + 1
                         Else
-                            Call Proc_behoort_bijRij(rijB, kolB, startB, startR, GEV)
+                            Call Proc_behoort_bijRij(rijB, kolB, startRij, startKol, GEV)
                             If GEV Then
                                 b_adm(jTab, 1) = inhoudB
-                                b_adm(jTab, 2) = iOudeKand
+                                b_adm(jTab, 2) = positie
                                 b_adm(jTab, 3) = "R"
                                 jTab = jTab + 1
-                                jscripAantal = jscripAantal + 1
+                                aantalPartners = aantalPartners + 1
                             Else
-                                Call Proc_behoort_bijKol(rijB, kolB, startB, startR, GEV)
+                                Call Proc_behoort_bijKol(rijB, kolB, startRij, startKol, GEV)
                                 If GEV Then
                                     b_adm(jTab, 1) = inhoudB
-                                    b_adm(jTab, 2) = iOudeKand
+                                    b_adm(jTab, 2) = positie
                                     b_adm(jTab, 3) = "K"
                                     jTab = jTab + 1
-                                    jscripAantal = jscripAantal + 1
+                                    aantalPartners = aantalPartners + 1
                                 End If
                             End If
                         End If ' blok oude
@@ -155,30 +153,30 @@ Partial Class SudokuForm
                 inhoudR = tab_naked_adm(rijR, kolR)
                 If Len(inhoudR) = 2 Then
                     If inhoudR = oudeRij Then
-                        iOudeKand = rijR & kolR
-                        Call Proc_behoort_bijBlok(rijR, kolR, startB, startR, GEV)
+                        positie = rijR & kolR
+                        Call Proc_behoort_bijBlok(rijR, kolR, startRij, startKol, GEV)
                         If GEV Then
                             b_adm(jTab, 1) = inhoudR
-                            b_adm(jTab, 2) = iOudeKand
+                            b_adm(jTab, 2) = positie
                             b_adm(jTab, 3) = "B"
                             jTab = jTab + 1
-                            jscripAantal = jscripAantal + 1
+                            aantalPartners = aantalPartners + 1
                         Else
-                            Call Proc_behoort_bijRij(rijR, kolR, startB, startR, GEV)
+                            Call Proc_behoort_bijRij(rijR, kolR, startRij, startKol, GEV)
                             If GEV Then
                                 b_adm(jTab, 1) = inhoudR
-                                b_adm(jTab, 2) = iOudeKand
+                                b_adm(jTab, 2) = positie
                                 b_adm(jTab, 3) = "R"
                                 jTab = jTab + 1
-                                jscripAantal = jscripAantal + 1
+                                aantalPartners = aantalPartners + 1
                             Else
-                                Call Proc_behoort_bijKol(rijR, kolR, startB, startR, GEV)
+                                Call Proc_behoort_bijKol(rijR, kolR, startRij, startKol, GEV)
                                 If GEV Then
                                     b_adm(jTab, 1) = inhoudR
-                                    b_adm(jTab, 2) = iOudeKand
+                                    b_adm(jTab, 2) = positie
                                     b_adm(jTab, 3) = "K"
                                     jTab = jTab + 1
-                                    jscripAantal = jscripAantal + 1
+                                    aantalPartners = aantalPartners + 1
                                 End If
                             End If
                         End If ' rij oude
@@ -192,30 +190,30 @@ Partial Class SudokuForm
                 inhoudK = tab_naked_adm(rijK, kolK)
                 If Len(inhoudK) = 2 Then
                     If inhoudK = oudeKol Then
-                        iOudeKand = rijK & kolK
-                        Call Proc_behoort_bijBlok(rijK, kolK, startB, startR, GEV)
+                        positie = rijK & kolK
+                        Call Proc_behoort_bijBlok(rijK, kolK, startRij, startKol, GEV)
                         If GEV Then
                             b_adm(jTab, 1) = inhoudK
-                            b_adm(jTab, 2) = iOudeKand
+                            b_adm(jTab, 2) = positie
                             b_adm(jTab, 3) = "B"
                             jTab = jTab + 1
-                            jscripAantal = jscripAantal + 1
+                            aantalPartners = aantalPartners + 1
                         Else
-                            Call Proc_behoort_bijRij(rijK, kolK, startB, startR, GEV)
+                            Call Proc_behoort_bijRij(rijK, kolK, startRij, startKol, GEV)
                             If GEV Then
                                 b_adm(jTab, 1) = inhoudK
-                                b_adm(jTab, 2) = iOudeKand
+                                b_adm(jTab, 2) = positie
                                 b_adm(jTab, 3) = "R"
                                 jTab = jTab + 1
-                                jscripAantal = jscripAantal + 1
+                                aantalPartners = aantalPartners + 1
                             Else
-                                Call Proc_behoort_bijKol(rijK, kolK, startB, startR, GEV)
+                                Call Proc_behoort_bijKol(rijK, kolK, startRij, startKol, GEV)
                                 If GEV Then
                                     b_adm(jTab, 1) = inhoudK
-                                    b_adm(jTab, 2) = iOudeKand
+                                    b_adm(jTab, 2) = positie
                                     b_adm(jTab, 3) = "K"
                                     jTab = jTab + 1
-                                    jscripAantal = jscripAantal + 1
+                                    aantalPartners = aantalPartners + 1
                                 End If
                             End If
                         End If ' kol oude
@@ -227,34 +225,34 @@ Partial Class SudokuForm
             For iTrip = 1 To 81
                 Call Proc_bep_pos(iTrip, rijTr, kolTr)
                 inhoudT = tab_naked_adm(rijTr, kolTr)
-                iOudeKand = rijTr & kolTr
+                positie = rijTr & kolTr
                 If Len(inhoudT) = 3 Then
                     ' Another cell with the same three candidates also counts as a partner. The
                     ' triple's own cell is excluded by comparing position strings.
-                    If inhoudT = oudeTriple And iOudeKand <> kand Then
-                        Call Proc_behoort_bijBlok(rijTr, kolTr, startB, startR, GEV)
+                    If inhoudT = oudeTriple And positie <> triplePositie Then
+                        Call Proc_behoort_bijBlok(rijTr, kolTr, startRij, startKol, GEV)
                         If GEV Then
                             b_adm(jTab, 1) = inhoudT
-                            b_adm(jTab, 2) = iOudeKand
+                            b_adm(jTab, 2) = positie
                             b_adm(jTab, 3) = "B"
                             jTab = jTab + 1
-                            jscripAantal = jscripAantal + 1
+                            aantalPartners = aantalPartners + 1
                         Else
-                            Call Proc_behoort_bijRij(rijTr, kolTr, startB, startR, GEV)
+                            Call Proc_behoort_bijRij(rijTr, kolTr, startRij, startKol, GEV)
                             If GEV Then
                                 b_adm(jTab, 1) = inhoudT
-                                b_adm(jTab, 2) = iOudeKand
+                                b_adm(jTab, 2) = positie
                                 b_adm(jTab, 3) = "R"
                                 jTab = jTab + 1
-                                jscripAantal = jscripAantal + 1
+                                aantalPartners = aantalPartners + 1
                             Else
-                                Call Proc_behoort_bijKol(rijTr, kolTr, startB, startR, GEV)
+                                Call Proc_behoort_bijKol(rijTr, kolTr, startRij, startKol, GEV)
                                 If GEV Then
                                     b_adm(jTab, 1) = inhoudT
-                                    b_adm(jTab, 2) = iOudeKand
+                                    b_adm(jTab, 2) = positie
                                     b_adm(jTab, 3) = "K"
                                     jTab = jTab + 1
-                                    jscripAantal = jscripAantal + 1
+                                    aantalPartners = aantalPartners + 1
                                 End If
                             End If
                         End If
@@ -263,9 +261,9 @@ Partial Class SudokuForm
             Next
 
             ' A triple is kept only with at least two partner cells.
-            If jscripAantal >= 2 Then ' uitzonderingen kandidaat en afhankelijk blok of rij of kol
+            If aantalPartners >= 2 Then ' uitzonderingen kandidaat en afhankelijk blok of rij of kol
                 CTab(nTriple, 1) = inhoud
-                CTab(nTriple, 2) = kand
+                CTab(nTriple, 2) = triplePositie
                 rijF = 1
                 kolF = 1
                 ' The first 15 slots are copied row by row into CTab columns 3 to 17. That gives
@@ -356,13 +354,13 @@ Partial Class SudokuForm
                             ' assumes single-digit rows and columns.
                             rijK = CInt(Mid$(CTab(jTrip, jCol - 1), 1, 1))
                             kolK = CInt(Mid$(CTab(jTrip, jCol - 1), 2, 1))
-                            startB = Mid$(CTab(jTrip, 2), 1, 1)
-                            startR = Mid$(CTab(jTrip, 2), 2, 1)
-                            Call Proc_behoort_bijRij(rijK, kolK, startB, startR, GEV)
+                            startRij = Mid$(CTab(jTrip, 2), 1, 1)
+                            startKol = Mid$(CTab(jTrip, 2), 2, 1)
+                            Call Proc_behoort_bijRij(rijK, kolK, startRij, startKol, GEV)
                             If GEV Then
                                 CTab(jTrip, jCol) = "R"
                             Else
-                                Call Proc_behoort_bijKol(rijK, kolK, startB, startR, GEV)
+                                Call Proc_behoort_bijKol(rijK, kolK, startRij, startKol, GEV)
                                 If GEV Then CTab(jTrip, jCol) = "K"
                             End If
                         End If

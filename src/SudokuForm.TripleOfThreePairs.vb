@@ -8,7 +8,7 @@ Partial Friend Class SudokuForm
     ''' </summary>
     Private Sub Proc_TripleVan3Paren()
         'drie paren die samen 3 mogelijkheden vormen: pair-pair-pair bv: 12 13 23
-        Dim Trip1, Trip2, Trip3, trip_ijx1, tab_knx2, tab_knx3, av_tijd As Integer
+        Dim Trip1, Trip2, Trip3, trip_ijx1, tab_knx2, tab_knx3, nTriple As Integer
         Dim col0, Rij0, col1, Rij1, col2, Rij2 As Integer
         Dim sw0, sw1, sw2, sw3, sw4, sw5, sw6, sw_1, sw_2, sw_paar As String
         Dim Trip0_alg(3) As Object
@@ -17,7 +17,7 @@ Partial Friend Class SudokuForm
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         ' pair1,pair2,pair3 zijn samen een triple in een rij of kolom
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-        av_tijd = 1
+        nTriple = 1
         sw0 = " " : sw1 = " "
         For trip_ijx1 = 1 To 81 'run cases
             Call Proc_bep_pos(trip_ijx1, Rij0, col0)
@@ -64,10 +64,10 @@ Partial Friend Class SudokuForm
                                     ' strings are stored low-high. Example: 12 and 13 share 1 and
                                     ' give sw_paar "23".
                                     If sw6 = sw_paar Then  'pair3 is het overblijvende pair
-                                        av_tijd = av_tijd + 1
+                                        nTriple = nTriple + 1
                                         Trip3 = CInt(Rij2 & col2) 'pair3 coord.
                                         ' All 81 cells are scanned, so matches spread over
-                                        ' different rows and columns are counted in av_tijd but
+                                        ' different rows and columns are counted in nTriple but
                                         ' remove nothing.
                                         If Rij0 = Rij1 And Rij0 = Rij2 Then 'in rij
                                             For pp = 1 To 3
