@@ -64,40 +64,39 @@ Partial Friend Class SudokuForm
 
 		If kol = 1 Then
 			Me.CellA.Item(rij).Text = CStr(tab_SUDO(rij, kol))
-			' &HFF is an OLE BGR value, so it gives pure red.
-			Me.CellA.Item(rij).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+			Me.CellA.Item(rij).ForeColor = System.Drawing.Color.Red
 		End If
 		If kol = 2 Then
 			Me.CellB.Item(rij).Text = CStr(tab_SUDO(rij, kol))
-			Me.CellB.Item(rij).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+			Me.CellB.Item(rij).ForeColor = System.Drawing.Color.Red
 		End If
 		If kol = 3 Then
 			Me.CellC.Item(rij).Text = CStr(tab_SUDO(rij, kol))
-			Me.CellC.Item(rij).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+			Me.CellC.Item(rij).ForeColor = System.Drawing.Color.Red
 		End If
 		If kol = 4 Then
 			Me.CellD.Item(rij).Text = CStr(tab_SUDO(rij, kol))
-			Me.CellD.Item(rij).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+			Me.CellD.Item(rij).ForeColor = System.Drawing.Color.Red
 		End If
 		If kol = 5 Then
 			Me.CellE.Item(rij).Text = CStr(tab_SUDO(rij, kol))
-			Me.CellE.Item(rij).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+			Me.CellE.Item(rij).ForeColor = System.Drawing.Color.Red
 		End If
 		If kol = 6 Then
 			Me.CellF.Item(rij).Text = CStr(tab_SUDO(rij, kol))
-			Me.CellF.Item(rij).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+			Me.CellF.Item(rij).ForeColor = System.Drawing.Color.Red
 		End If
 		If kol = 7 Then
 			Me.CellG.Item(rij).Text = CStr(tab_SUDO(rij, kol))
-			Me.CellG.Item(rij).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+			Me.CellG.Item(rij).ForeColor = System.Drawing.Color.Red
 		End If
 		If kol = 8 Then
 			Me.CellH.Item(rij).Text = CStr(tab_SUDO(rij, kol))
-			Me.CellH.Item(rij).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+			Me.CellH.Item(rij).ForeColor = System.Drawing.Color.Red
 		End If
 		If kol = 9 Then
 			Me.CellI.Item(rij).Text = CStr(tab_SUDO(rij, kol))
-			Me.CellI.Item(rij).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFF)
+			Me.CellI.Item(rij).ForeColor = System.Drawing.Color.Red
 		End If
 		' The message box is the only pause between the red write above and the colour reset
 		' below. With the box unchecked, the red is overwritten at once and never shows.

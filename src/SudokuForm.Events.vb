@@ -108,15 +108,15 @@ Partial Friend Class SudokuForm
         Dim R As Integer
         R = 1
         Do
-            CellA(R).ForeColor = Drawing.ColorTranslator.FromOle(&H808080)
-            CellB(R).ForeColor = Drawing.ColorTranslator.FromOle(&H808080)
-            CellC(R).ForeColor = Drawing.ColorTranslator.FromOle(&H808080)
-            CellD(R).ForeColor = Drawing.ColorTranslator.FromOle(&H808080)
-            CellE(R).ForeColor = Drawing.ColorTranslator.FromOle(&H808080)
-            CellF(R).ForeColor = Drawing.ColorTranslator.FromOle(&H808080)
-            CellG(R).ForeColor = Drawing.ColorTranslator.FromOle(&H808080)
-            CellH(R).ForeColor = Drawing.ColorTranslator.FromOle(&H808080)
-            CellI(R).ForeColor = Drawing.ColorTranslator.FromOle(&H808080)
+            CellA(R).ForeColor = Drawing.Color.Gray
+            CellB(R).ForeColor = Drawing.Color.Gray
+            CellC(R).ForeColor = Drawing.Color.Gray
+            CellD(R).ForeColor = Drawing.Color.Gray
+            CellE(R).ForeColor = Drawing.Color.Gray
+            CellF(R).ForeColor = Drawing.Color.Gray
+            CellG(R).ForeColor = Drawing.Color.Gray
+            CellH(R).ForeColor = Drawing.Color.Gray
+            CellI(R).ForeColor = Drawing.Color.Gray
             R = R + 1
         Loop Until R = 10
         KOMPLEET = False
