@@ -885,10 +885,6 @@ Partial Friend Class SudokuForm
         Dim supkol As Integer
         Dim rijLoc2 As String
         Dim kolLoc2 As String
-        Dim rijStr1 As String
-        Dim rijStr2 As String
-        Dim kolStr2 As String
-        Dim kolStr1 As String
         Dim mogelijk1 As Integer
         Dim mogelijk2 As Integer
         Dim UIT1 As String = ""
@@ -971,11 +967,6 @@ Partial Friend Class SudokuForm
         ' With more or fewer than two empty cells nothing is written and UP stays unchanged.
         If mogelijk1 = 2 Then
             UP = UP + 1
-
-            rijStr1 = Mid(UIT2, 1, 1)
-            kolStr1 = Mid(UIT2, 2, 1)
-            rijStr2 = Mid(UIT1, 1, 1)
-            kolStr2 = Mid(UIT1, 2, 1)
 
             ' identificatie voor welke MOgelijkheden (1 t/m 9) op lege plekken de mogelijkheid bezetten
             For i = 1 To 9
